@@ -15,11 +15,11 @@ Public Class FarsiGridLocalizer
             Return Cul
         End Get
         Set(ByVal Value As String)
-            ' The name is stored before the CultureInfo is built. If the constructor throws for
-            ' Nothing or an unknown culture name, Culture keeps the rejected name while the
-            ' resource culture stays as it was.
+            ' The CultureInfo is built before the name is stored. If the constructor throws for
+            ' Nothing or an unknown culture name, Culture and the resource culture both stay as
+            ' they were.
+            My.Resources.Culture = New System.Globalization.CultureInfo(Value)
             Cul = Value
-            My.Resources.Culture = New System.Globalization.CultureInfo(Cul)
         End Set
     End Property
     Public Overrides Function GetLocalizedString(ByVal id As DevExpress.XtraGrid.Localization.GridStringId) As String

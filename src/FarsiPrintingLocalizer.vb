@@ -115,7 +115,7 @@ Public Class FarsiPrintingLocalizer
             Case DevExpress.XtraPrinting.Localization.PreviewStringId.MPForm_Lbl_Pages
                 Return My.Resources.PreviewStringId_MPForm_Lbl_Pages
             ' Messages shown to the user during document creation and printing. Each id has its
-            ' own resource, except where a branch below returns another id's property.
+            ' own resource.
             Case DevExpress.XtraPrinting.Localization.PreviewStringId.Msg_CreatingDocument
                 Return My.Resources.PreviewStringId_Msg_CreatingDocument
             Case DevExpress.XtraPrinting.Localization.PreviewStringId.Msg_CustomDrawWarning
@@ -133,7 +133,7 @@ Public Class FarsiPrintingLocalizer
             Case DevExpress.XtraPrinting.Localization.PreviewStringId.Msg_PageMarginsWarning
                 Return My.Resources.PreviewStringId_Msg_PageMarginsWarning
             Case DevExpress.XtraPrinting.Localization.PreviewStringId.Msg_UnavailableNetPrinter
-                Return My.Resources.PreviewStringId_Msg_PageMarginsWarning
+                Return My.Resources.PreviewStringId_Msg_UnavailableNetPrinter
             Case DevExpress.XtraPrinting.Localization.PreviewStringId.Msg_WrongPageSettings
                 Return My.Resources.PreviewStringId_Msg_WrongPageSettings
             Case DevExpress.XtraPrinting.Localization.PreviewStringId.Msg_WrongPrinter

@@ -43,6 +43,28 @@ Public Class LocalizerTests
     End Sub
 
     <Fact>
+    Public Sub UnavailableNetPrinterHasItsOwnMessage()
+        Example.Program.Install("fa-IR")
+        Dim printer = PreviewLocalizer.Active.GetLocalizedString(PreviewStringId.Msg_UnavailableNetPrinter)
+        Dim margins = PreviewLocalizer.Active.GetLocalizedString(PreviewStringId.Msg_PageMarginsWarning)
+        Assert.NotEmpty(printer)
+        Assert.NotEmpty(margins)
+        Assert.NotEqual(margins, printer)
+    End Sub
+
+    <Fact>
+    Public Sub CultureKeepsLastAcceptedName()
+        Example.Program.Install("fa-IR")
+        Dim grid = CType(GridLocalizer.Active, FarsiGridLocalizer)
+        Assert.Equal("fa-IR", grid.Culture)
+        Assert.True(IsPersian(Localizer.Active.GetLocalizedString(StringId.OK)))
+        Assert.True(IsPersian(GridLocalizer.Active.GetLocalizedString(CType(5, GridStringId))))
+        Assert.True(IsPersian(PreviewLocalizer.Active.GetLocalizedString(PreviewStringId.MenuItem_File)))
+        Assert.Throws(Of System.Globalization.CultureNotFoundException)(Sub() grid.Culture = "no such culture!")
+        Assert.Equal("fa-IR", grid.Culture)
+    End Sub
+
+    <Fact>
     Public Sub IdsWithoutCaseGetEmptyText()
         Example.Program.Install("fa-IR")
         Assert.Equal("", Localizer.Active.GetLocalizedString(CType(9999, StringId)))
