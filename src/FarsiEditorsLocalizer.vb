@@ -237,10 +237,9 @@ Public Class FarsiEditorsLocalizer
             Case StringId.XtraMessageBoxYesButtonText
                 Return My.Resources.StringId_XtraMessageBoxYesButtonText
 
-            ' Any id not listed returns an empty string. MyBase.GetLocalizedString is never
-            ' called, so the base class's text is never used for these ids.
+            ' Any id not listed gets the base class's text.
             Case Else
-                Return ""
+                Return MyBase.GetLocalizedString(id)
         End Select
     End Function
 

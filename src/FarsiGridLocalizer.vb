@@ -105,10 +105,9 @@ Public Class FarsiGridLocalizer
                 Return My.Resources.GridStringId_MenuGroupPanelFullCollapse
             Case 48
                 Return My.Resources.GridStringId_MenuGroupPanelFullExpand
-            ' Unlisted ids, including any added to the enum later, return an empty string. The
-            ' base class is never consulted.
+            ' Unlisted ids, including any added to the enum later, get the base class's text.
             Case Else
-                RetStr = ""
+                RetStr = MyBase.GetLocalizedString(id)
         End Select
         Return RetStr
     End Function

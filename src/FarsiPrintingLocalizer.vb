@@ -315,11 +315,10 @@ Public Class FarsiPrintingLocalizer
                 Return My.Resources.PreviewStringId_WMForm_ZOrderRgrItem_Behind
             Case DevExpress.XtraPrinting.Localization.PreviewStringId.WMForm_ZOrderRgrItem_InFront
                 Return My.Resources.PreviewStringId_WMForm_ZOrderRgrItem_InFront
-            ' Any id without its own Case falls through to here and gets empty text, not the
-            ' library's built-in wording. A new id needs its own Case and resource entry, or the
-            ' matching caption, tooltip or message shows up blank.
+            ' Any id without its own Case falls through to here and gets the library's built-in
+            ' wording. A new id needs its own Case and resource entry to be shown in Persian.
             Case Else
-                Return ""
+                Return MyBase.GetLocalizedString(id)
         End Select
 
     End Function

@@ -65,11 +65,11 @@ Public Class LocalizerTests
     End Sub
 
     <Fact>
-    Public Sub IdsWithoutCaseGetEmptyText()
+    Public Sub IdsWithoutCaseGetBaseText()
         Example.Program.Install("fa-IR")
-        Assert.Equal("", Localizer.Active.GetLocalizedString(CType(9999, StringId)))
-        Assert.Equal("", GridLocalizer.Active.GetLocalizedString(CType(27, GridStringId)))
-        Assert.Equal("", PreviewLocalizer.Active.GetLocalizedString(CType(9999, PreviewStringId)))
+        Assert.NotEmpty(Localizer.Active.GetLocalizedString(CType(9999, StringId)))
+        Assert.NotEmpty(GridLocalizer.Active.GetLocalizedString(CType(27, GridStringId)))
+        Assert.NotEmpty(PreviewLocalizer.Active.GetLocalizedString(CType(9999, PreviewStringId)))
     End Sub
 
 End Class

@@ -1,5 +1,6 @@
 ' Stand-in for the DevExpress localization types, which no registry here serves. It holds only
-' what this library's localizers and their callers use: no texts of its own and no controls.
+' what this library's localizers and their callers use: no controls, and as default text only
+' the id's name.
 Namespace DevExpress.XtraGrid.Localization
 
     Public Enum GridStringId
@@ -50,7 +51,13 @@ Namespace DevExpress.XtraGrid.Localization
 
         Public MustOverride ReadOnly Property Language() As String
 
-        Public MustOverride Function GetLocalizedString(ByVal id As GridStringId) As String
+        ''' <summary>
+        ''' The default text for an id that a localizer leaves to its base class. The stand-in has
+        ''' none of the real wording, so it answers with the id's name.
+        ''' </summary>
+        Public Overridable Function GetLocalizedString(ByVal id As GridStringId) As String
+            Return id.ToString()
+        End Function
 
     End Class
 
