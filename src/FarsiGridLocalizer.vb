@@ -24,7 +24,6 @@ Public Class FarsiGridLocalizer
     End Property
     Public Overrides Function GetLocalizedString(ByVal id As DevExpress.XtraGrid.Localization.GridStringId) As String
 
-        Dim RetStr As String = ""
         ' The enum is compared by its Integer value, so these cases depend on the GridStringId
         ' numbering in the referenced XtraGrid assembly. If that numbering changes, captions land
         ' on the wrong items with no compile error.
@@ -107,9 +106,8 @@ Public Class FarsiGridLocalizer
                 Return My.Resources.GridStringId_MenuGroupPanelFullExpand
             ' Unlisted ids, including any added to the enum later, get the base class's text.
             Case Else
-                RetStr = MyBase.GetLocalizedString(id)
+                Return MyBase.GetLocalizedString(id)
         End Select
-        Return RetStr
     End Function
 
     Public Overrides ReadOnly Property Language() As String
